@@ -143,12 +143,12 @@ Public Class Form1
             flstpng.SelectedIndex = 0
             lstimagetitle.Items.Add(flstpng.SelectedItem)
             ' Names come from flstpng, whose Pattern limits them to the eight supported
-            ' extensions. Path and name are joined with a literal backslash.
-            lstimagelocation.Items.Add(flstpng.Path & "\" & flstpng.SelectedItem.ToString)
+            ' extensions. Path and name are joined with the path separator.
+            lstimagelocation.Items.Add(flstpng.Path & IO.Path.DirectorySeparatorChar & flstpng.SelectedItem.ToString)
             While flstpng.SelectedIndex <> flstpng.Items.Count - 1
                 flstpng.SelectedIndex = flstpng.SelectedIndex + 1
                 lstimagetitle.Items.Add(flstpng.SelectedItem)
-                lstimagelocation.Items.Add(flstpng.Path & "\" & flstpng.SelectedItem.ToString)
+                lstimagelocation.Items.Add(flstpng.Path & IO.Path.DirectorySeparatorChar & flstpng.SelectedItem.ToString)
             End While
             Timer1.Stop()
             ' Index 0 is the first item of the whole list, not the first file of this folder, when
@@ -167,7 +167,7 @@ Public Class Form1
         ' The name is built from hour, minute and millisecond with no padding and no seconds.
         ' 10:05 at 123 ms gives clipboarditem105123.png, and 10:51 at 23 ms gives the same name.
         ' The file goes to the process's current directory.
-        Dim filelocation As String = My.Computer.FileSystem.CurrentDirectory & "\" & "clipboarditem" & Date.Now.Hour.ToString & Date.Now.Minute.ToString & Date.Now.Millisecond.ToString & ".png"
+        Dim filelocation As String = My.Computer.FileSystem.CurrentDirectory & IO.Path.DirectorySeparatorChar & "clipboarditem" & Date.Now.Hour.ToString & Date.Now.Minute.ToString & Date.Now.Millisecond.ToString & ".png"
 
         My.Computer.Clipboard.GetImage.Save(filelocation)
 

@@ -75,14 +75,14 @@ Public Class convert
         Dim OPformatEMF As System.Drawing.Imaging.ImageFormat = Imaging.ImageFormat.Emf
         Dim OPformatICO As System.Drawing.Imaging.ImageFormat = Imaging.ImageFormat.Icon
 
-        ' Each branch saves pic1.Image as TextBox1.Text & "\" & base name & Label3.Text. The base
+        ' Each branch saves pic1.Image as TextBox1.Text & the path separator & base name & Label3.Text. The base
         ' name comes from Form1.lstimagelocation's current selection. For example, folder C:\out,
         ' item C:\pics\cat.png and Label3 ".png" give C:\out\cat.png.
         If lblfileextension.Text = "PNG" Then
             ' Selecting index 0 raises SelectedIndexChanged, which loads the first picture into
             ' pic1 before it is saved.
             checkedListBox1.SelectedIndex = 0
-            pic1.Image.Save(TextBox1.Text & "\" & System.IO.Path.GetFileNameWithoutExtension(Form1.lstimagelocation.SelectedItem.ToString) & Label3.Text, OPformatPN)
+            pic1.Image.Save(TextBox1.Text & IO.Path.DirectorySeparatorChar & System.IO.Path.GetFileNameWithoutExtension(Form1.lstimagelocation.SelectedItem.ToString) & Label3.Text, OPformatPN)
 
             ' The first item is saved before the loop, and each pass moves one item ahead and
             ' saves it. With 3 items, saves happen at index 0, 1 and 2, so Count saves in all.
@@ -92,86 +92,86 @@ Public Class convert
                 converting.lblcurrent.Text = checkedListBox1.SelectedIndex + 1
                 checkedListBox1.SelectedIndex = checkedListBox1.SelectedIndex + 1
 
-                pic1.Image.Save(TextBox1.Text & "\" & System.IO.Path.GetFileNameWithoutExtension(Form1.lstimagelocation.SelectedItem.ToString) & Label3.Text, OPformatPN)
+                pic1.Image.Save(TextBox1.Text & IO.Path.DirectorySeparatorChar & System.IO.Path.GetFileNameWithoutExtension(Form1.lstimagelocation.SelectedItem.ToString) & Label3.Text, OPformatPN)
             Loop
             ' Stopping here keeps the next tick from running the whole batch again.
             Timer1.Stop()
         End If
         If lblfileextension.Text = "JPEG" Then
             checkedListBox1.SelectedIndex = 0
-            pic1.Image.Save(TextBox1.Text & "\" & System.IO.Path.GetFileNameWithoutExtension(Form1.lstimagelocation.SelectedItem.ToString) & Label3.Text, OPformatJPEG)
+            pic1.Image.Save(TextBox1.Text & IO.Path.DirectorySeparatorChar & System.IO.Path.GetFileNameWithoutExtension(Form1.lstimagelocation.SelectedItem.ToString) & Label3.Text, OPformatJPEG)
 
             Do Until checkedListBox1.SelectedIndex = checkedListBox1.Items.Count - 1
                 converting.lblcurrent.Text = checkedListBox1.SelectedIndex + 1
                 checkedListBox1.SelectedIndex = checkedListBox1.SelectedIndex + 1
-                pic1.Image.Save(TextBox1.Text & "\" & System.IO.Path.GetFileNameWithoutExtension(Form1.lstimagelocation.SelectedItem.ToString) & Label3.Text, OPformatJPEG)
+                pic1.Image.Save(TextBox1.Text & IO.Path.DirectorySeparatorChar & System.IO.Path.GetFileNameWithoutExtension(Form1.lstimagelocation.SelectedItem.ToString) & Label3.Text, OPformatJPEG)
             Loop
             Timer1.Stop()
         End If
         If lblfileextension.Text = "JPG" Then
             checkedListBox1.SelectedIndex = 0
-            pic1.Image.Save(TextBox1.Text & "\" & System.IO.Path.GetFileNameWithoutExtension(Form1.lstimagelocation.SelectedItem.ToString) & Label3.Text, OPformatJPG)
+            pic1.Image.Save(TextBox1.Text & IO.Path.DirectorySeparatorChar & System.IO.Path.GetFileNameWithoutExtension(Form1.lstimagelocation.SelectedItem.ToString) & Label3.Text, OPformatJPG)
 
             Do Until checkedListBox1.SelectedIndex = checkedListBox1.Items.Count - 1
                 converting.lblcurrent.Text = checkedListBox1.SelectedIndex + 1
                 checkedListBox1.SelectedIndex = checkedListBox1.SelectedIndex + 1
-                pic1.Image.Save(TextBox1.Text & "\" & System.IO.Path.GetFileNameWithoutExtension(Form1.lstimagelocation.SelectedItem.ToString) & Label3.Text, OPformatJPG)
+                pic1.Image.Save(TextBox1.Text & IO.Path.DirectorySeparatorChar & System.IO.Path.GetFileNameWithoutExtension(Form1.lstimagelocation.SelectedItem.ToString) & Label3.Text, OPformatJPG)
             Loop
             Timer1.Stop()
         End If
         If lblfileextension.Text = "GIF" Then
             checkedListBox1.SelectedIndex = 0
-            pic1.Image.Save(TextBox1.Text & "\" & System.IO.Path.GetFileNameWithoutExtension(Form1.lstimagelocation.SelectedItem.ToString) & Label3.Text, OPformatGIF)
+            pic1.Image.Save(TextBox1.Text & IO.Path.DirectorySeparatorChar & System.IO.Path.GetFileNameWithoutExtension(Form1.lstimagelocation.SelectedItem.ToString) & Label3.Text, OPformatGIF)
 
             Do Until checkedListBox1.SelectedIndex = checkedListBox1.Items.Count - 1
                 converting.lblcurrent.Text = checkedListBox1.SelectedIndex + 1
                 checkedListBox1.SelectedIndex = checkedListBox1.SelectedIndex + 1
-                pic1.Image.Save(TextBox1.Text & "\" & System.IO.Path.GetFileNameWithoutExtension(Form1.lstimagelocation.SelectedItem.ToString) & Label3.Text, OPformatGIF)
+                pic1.Image.Save(TextBox1.Text & IO.Path.DirectorySeparatorChar & System.IO.Path.GetFileNameWithoutExtension(Form1.lstimagelocation.SelectedItem.ToString) & Label3.Text, OPformatGIF)
             Loop
             Timer1.Stop()
 
         End If
         If lblfileextension.Text = "BMP" Then
             checkedListBox1.SelectedIndex = 0
-            pic1.Image.Save(TextBox1.Text & "\" & System.IO.Path.GetFileNameWithoutExtension(Form1.lstimagelocation.SelectedItem.ToString) & Label3.Text, OPformatBMP)
+            pic1.Image.Save(TextBox1.Text & IO.Path.DirectorySeparatorChar & System.IO.Path.GetFileNameWithoutExtension(Form1.lstimagelocation.SelectedItem.ToString) & Label3.Text, OPformatBMP)
 
             Do Until checkedListBox1.SelectedIndex = checkedListBox1.Items.Count - 1
                 converting.lblcurrent.Text = checkedListBox1.SelectedIndex + 1
                 checkedListBox1.SelectedIndex = checkedListBox1.SelectedIndex + 1
-                pic1.Image.Save(TextBox1.Text & "\" & System.IO.Path.GetFileNameWithoutExtension(Form1.lstimagelocation.SelectedItem.ToString) & Label3.Text, OPformatBMP)
+                pic1.Image.Save(TextBox1.Text & IO.Path.DirectorySeparatorChar & System.IO.Path.GetFileNameWithoutExtension(Form1.lstimagelocation.SelectedItem.ToString) & Label3.Text, OPformatBMP)
             Loop
             Timer1.Stop()
         End If
         If lblfileextension.Text = "EMF" Then
             checkedListBox1.SelectedIndex = 0
-            pic1.Image.Save(TextBox1.Text & "\" & System.IO.Path.GetFileNameWithoutExtension(Form1.lstimagelocation.SelectedItem.ToString) & Label3.Text, OPformatEMF)
+            pic1.Image.Save(TextBox1.Text & IO.Path.DirectorySeparatorChar & System.IO.Path.GetFileNameWithoutExtension(Form1.lstimagelocation.SelectedItem.ToString) & Label3.Text, OPformatEMF)
 
             Do Until checkedListBox1.SelectedIndex = checkedListBox1.Items.Count - 1
                 converting.lblcurrent.Text = checkedListBox1.SelectedIndex + 1
                 checkedListBox1.SelectedIndex = checkedListBox1.SelectedIndex + 1
-                pic1.Image.Save(TextBox1.Text & "\" & System.IO.Path.GetFileNameWithoutExtension(Form1.lstimagelocation.SelectedItem.ToString) & Label3.Text, OPformatEMF)
+                pic1.Image.Save(TextBox1.Text & IO.Path.DirectorySeparatorChar & System.IO.Path.GetFileNameWithoutExtension(Form1.lstimagelocation.SelectedItem.ToString) & Label3.Text, OPformatEMF)
             Loop
             Timer1.Stop()
         End If
         If lblfileextension.Text = "WMF" Then
             checkedListBox1.SelectedIndex = 0
-            pic1.Image.Save(TextBox1.Text & "\" & System.IO.Path.GetFileNameWithoutExtension(Form1.lstimagelocation.SelectedItem.ToString) & Label3.Text, OPformatWMF)
+            pic1.Image.Save(TextBox1.Text & IO.Path.DirectorySeparatorChar & System.IO.Path.GetFileNameWithoutExtension(Form1.lstimagelocation.SelectedItem.ToString) & Label3.Text, OPformatWMF)
 
             Do Until checkedListBox1.SelectedIndex = checkedListBox1.Items.Count - 1
                 converting.lblcurrent.Text = checkedListBox1.SelectedIndex + 1
                 checkedListBox1.SelectedIndex = checkedListBox1.SelectedIndex + 1
-                pic1.Image.Save(TextBox1.Text & "\" & System.IO.Path.GetFileNameWithoutExtension(Form1.lstimagelocation.SelectedItem.ToString) & Label3.Text, OPformatWMF)
+                pic1.Image.Save(TextBox1.Text & IO.Path.DirectorySeparatorChar & System.IO.Path.GetFileNameWithoutExtension(Form1.lstimagelocation.SelectedItem.ToString) & Label3.Text, OPformatWMF)
             Loop
             Timer1.Stop()
         End If
         If lblfileextension.Text = "ICO" Then
             checkedListBox1.SelectedIndex = 0
-            pic1.Image.Save(TextBox1.Text & "\" & System.IO.Path.GetFileNameWithoutExtension(Form1.lstimagelocation.SelectedItem.ToString) & Label3.Text, OPformatBMP)
+            pic1.Image.Save(TextBox1.Text & IO.Path.DirectorySeparatorChar & System.IO.Path.GetFileNameWithoutExtension(Form1.lstimagelocation.SelectedItem.ToString) & Label3.Text, OPformatBMP)
 
             Do Until checkedListBox1.SelectedIndex = checkedListBox1.Items.Count - 1
                 converting.lblcurrent.Text = checkedListBox1.SelectedIndex + 1
                 checkedListBox1.SelectedIndex = checkedListBox1.SelectedIndex + 1
-                pic1.Image.Save(TextBox1.Text & "\" & System.IO.Path.GetFileNameWithoutExtension(Form1.lstimagelocation.SelectedItem.ToString) & Label3.Text, OPformatBMP)
+                pic1.Image.Save(TextBox1.Text & IO.Path.DirectorySeparatorChar & System.IO.Path.GetFileNameWithoutExtension(Form1.lstimagelocation.SelectedItem.ToString) & Label3.Text, OPformatBMP)
             Loop
             Timer1.Stop()
         End If

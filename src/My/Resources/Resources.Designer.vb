@@ -247,7 +247,7 @@ Namespace My.Resources
         '<summary>
         '  Looks up a localized resource of type System.Drawing.Bitmap.
         '</summary>
-        Friend ReadOnly Property null() As System.Drawing.Bitmap
+        Friend ReadOnly Property _null() As System.Drawing.Bitmap
             Get
                 Dim obj As Object = ResourceManager.GetObject("null", resourceCulture)
                 Return CType(obj,System.Drawing.Bitmap)
