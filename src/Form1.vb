@@ -339,10 +339,10 @@ Public Class Form1
             MsgBox("Please select some images to convert")
             Exit Sub
         End If
-        convert.Show()
         ' Cleared first so a second launch does not append to the previous batch.
         convert.checkedListBox1.Items.Clear()
         convert.lblfileextension.Text = "PNG"
+        convert.Show()
 
         ' The VB bound is Count - 1, so the array holds exactly Count items. The guard above keeps
         ' Count at least 1.
@@ -361,9 +361,9 @@ Public Class Form1
             MsgBox("Please select some images to convert")
             Exit Sub
         End If
-        convert.Show()
         convert.checkedListBox1.Items.Clear()
         convert.lblfileextension.Text = "GIF"
+        convert.Show()
 
         Dim items(lstimagetitle.CheckedItems.Count - 1) As Object
         lstimagetitle.CheckedItems.CopyTo(items, 0)
@@ -378,9 +378,9 @@ Public Class Form1
             MsgBox("Please select some images to convert")
             Exit Sub
         End If
-        convert.Show()
         convert.checkedListBox1.Items.Clear()
         convert.lblfileextension.Text = "JPG"
+        convert.Show()
 
         Dim items(lstimagetitle.CheckedItems.Count - 1) As Object
         lstimagetitle.CheckedItems.CopyTo(items, 0)
@@ -395,9 +395,9 @@ Public Class Form1
             MsgBox("Please select some images to convert")
             Exit Sub
         End If
-        convert.Show()
         convert.checkedListBox1.Items.Clear()
         convert.lblfileextension.Text = "JPEG"
+        convert.Show()
 
         Dim items(lstimagetitle.CheckedItems.Count - 1) As Object
         lstimagetitle.CheckedItems.CopyTo(items, 0)
@@ -412,9 +412,9 @@ Public Class Form1
             MsgBox("Please select some images to convert")
             Exit Sub
         End If
-        convert.Show()
         convert.checkedListBox1.Items.Clear()
         convert.lblfileextension.Text = "BMP"
+        convert.Show()
 
         Dim items(lstimagetitle.CheckedItems.Count - 1) As Object
         lstimagetitle.CheckedItems.CopyTo(items, 0)
@@ -429,9 +429,9 @@ Public Class Form1
             MsgBox("Please select some images to convert")
             Exit Sub
         End If
-        convert.Show()
         convert.checkedListBox1.Items.Clear()
         convert.lblfileextension.Text = "EMF"
+        convert.Show()
 
         Dim items(lstimagetitle.CheckedItems.Count - 1) As Object
         lstimagetitle.CheckedItems.CopyTo(items, 0)
@@ -447,9 +447,9 @@ Public Class Form1
             MsgBox("Please select some images to convert")
             Exit Sub
         End If
-        convert.Show()
         convert.checkedListBox1.Items.Clear()
         convert.lblfileextension.Text = "WMF"
+        convert.Show()
 
         Dim items(lstimagetitle.CheckedItems.Count - 1) As Object
         lstimagetitle.CheckedItems.CopyTo(items, 0)
@@ -464,9 +464,9 @@ Public Class Form1
             MsgBox("Please select some images to convert")
             Exit Sub
         End If
-        convert.Show()
         convert.checkedListBox1.Items.Clear()
         convert.lblfileextension.Text = "ICO"
+        convert.Show()
 
         Dim items(lstimagetitle.CheckedItems.Count - 1) As Object
         lstimagetitle.CheckedItems.CopyTo(items, 0)
