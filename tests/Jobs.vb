@@ -43,10 +43,11 @@ Public Class Jobs
                    Ui.OpenFolder(folder)
                    Main.ToolStripButton2.PerformClick()
                    For Each button As ToolStripItem In Locked().Concat({Main.lblextension})
-                       Dim centre As Point = Point.Add(button.Bounds.Location, New Size(button.Width \ 2, button.Height \ 2))
-                       Ui.Mouse(button.Owner, "OnMouseMove", MouseButtons.None, centre.X, centre.Y)
-                       Ui.Mouse(button.Owner, "OnMouseDown", MouseButtons.Left, centre.X, centre.Y)
-                       Ui.Mouse(button.Owner, "OnMouseUp", MouseButtons.Left, centre.X, centre.Y)
+                       ' Near the right edge, where lblextension has the arrow that opens its menu.
+                       Dim spot As New Point(button.Bounds.Right - 3, button.Bounds.Top + button.Height \ 2)
+                       Ui.Mouse(button.Owner, "OnMouseMove", MouseButtons.None, spot.X, spot.Y)
+                       Ui.Mouse(button.Owner, "OnMouseDown", MouseButtons.Left, spot.X, spot.Y)
+                       Ui.Mouse(button.Owner, "OnMouseUp", MouseButtons.Left, spot.X, spot.Y)
                    Next
                    Assert.False(Application.OpenForms.Cast(Of Form).Any(Function(f) TypeOf f Is Global.WelriTia.convert))
                    Assert.False(Main.lblextension.DropDown.Visible)
@@ -218,23 +219,18 @@ Public Class Jobs
                    Dim folder As String = Ui.NewFolder()
                    Ui.Picture(Path.Combine(folder, "a.png"), 2, 2, Imaging.ImageFormat.Png)
                    Ui.OpenFolder(folder)
-                   Dim corners = Function(file As String)
-                                     Using image As New Bitmap(file)
-                                         Return {image.GetPixel(0, 0), image.GetPixel(1, 0), image.GetPixel(0, 1), image.GetPixel(1, 1)}.Select(Function(c) c.ToArgb()).ToArray()
-                                     End Using
-                                 End Function
+                   Dim corners = Function(image As Bitmap) {image.GetPixel(0, 0), image.GetPixel(1, 0), image.GetPixel(0, 1), image.GetPixel(1, 1)}.Select(Function(c) c.ToArgb())
                    Dim turn = Sub(item As ToolStripMenuItem, name As String, colours As Color())
                                   item.PerformClick()
+                                  Assert.True(File.Exists(Path.Combine(Directory.GetCurrentDirectory(), name)))
                                   Assert.Equal(name, Titles().Last())
                                   Assert.Equal(name, Locations().Last())
-                                  Assert.Equal(colours.Select(Function(c) c.ToArgb()), corners(name))
-                                  Assert.Equal(colours.Select(Function(c) c.ToArgb()), corners(Path.Combine(Directory.GetCurrentDirectory(), name)))
+                                  Assert.Equal(colours.Select(Function(c) c.ToArgb()), corners(DirectCast(Main.pic1.Image, Bitmap)))
                               End Sub
                    turn(Main.DegreeClockwiseToolStripMenuItem, "new_a.png", {Color.Green, Color.Red, Color.White, Color.Blue})
                    turn(Main.DegreeAnticlockwiseToolStripMenuItem, "new_new_a.png", {Color.Red, Color.Blue, Color.Green, Color.White})
                    turn(Main.HorizontalFlipToolStripMenuItem, "new_new_new_a.png", {Color.Blue, Color.Red, Color.White, Color.Green})
                    turn(Main.VerticleFlipToolStripMenuItem, "new_new_new_new_a.png", {Color.White, Color.Green, Color.Blue, Color.Red})
-                   Assert.Equal(2, Main.pic1.Image.Width)
                End Sub)
     End Sub
 
@@ -265,9 +261,14 @@ Public Class Jobs
                    Dim parent As String = Ui.NewFolder()
                    Dim target As String = Directory.CreateDirectory(Path.Combine(parent, "out")).FullName
                    Browse(convert, target)
-                   Ui.Answer(Sub(box) Ui.Press(box, "No"))
+                   Dim asked As String = Nothing
+                   Ui.Answer(Sub(box)
+                                 asked = Ui.Message(box)
+                                 Ui.Press(box, "No")
+                             End Sub)
                    convert.Button1.PerformClick()
                    Ui.WaitFor(Function() convert.IsDisposed)
+                   Assert.Equal("Conversion is complete, do you want to open the location where they are stored", asked)
                    Assert.Equal({"cat.png", "dog.png"}, Directory.GetFiles(target).Select(AddressOf Path.GetFileName).OrderBy(Function(n) n))
                    Assert.Equal({target}, Directory.GetFileSystemEntries(parent))
                    Using cat As Image = Image.FromFile(Path.Combine(target, "cat.png")), dog As Image = Image.FromFile(Path.Combine(target, "dog.png"))

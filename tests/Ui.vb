@@ -79,11 +79,16 @@ Friend Module Ui
         dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = text).PerformClick()
     End Sub
 
+    ''' <summary>The text of an open message box.</summary>
+    Friend Function Message(ByVal box As Form) As String
+        Return CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box))
+    End Function
+
     ''' <summary>Does click, answers the message box that it opens with OK, and returns its text.</summary>
     Friend Function Said(ByVal click As Action) As String
         Dim text As String = Nothing
         Answer(Sub(box)
-                   text = CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box))
+                   text = Message(box)
                    box.DialogResult = DialogResult.OK
                End Sub)
         click()
