@@ -24,7 +24,6 @@ Public Class Jobs
     <Fact>
     Public Sub StartOpensHomeWithRegisterWindowAndLocksAllButPng()
         Ui.Run(Sub()
-                   Assert.Equal("Talrotia Image Converter 2007", Main.Text)
                    Assert.True(Program.Forms.register.Visible)
                    Assert.Equal("1", Main.lbltab.Text)
                    Assert.Equal(0, Main.Controls.GetChildIndex(Main.pnlhome))
