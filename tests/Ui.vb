@@ -95,7 +95,7 @@ Friend Module Ui
         Return text
     End Function
 
-    ''' <summary>Raises a mouse event (OnMouseDown, OnMouseMove, OnMouseUp) on a control, as the pointer does.</summary>
+    ''' <summary>Raises a pointer event (OnClick, OnMouseDown, OnMouseMove, OnMouseUp) on a control, as the pointer does.</summary>
     Friend Sub Mouse(ByVal target As Control, ByVal handler As String, ByVal button As MouseButtons, ByVal x As Integer, ByVal y As Integer)
         target.GetType().GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {New MouseEventArgs(button, 1, x, y, 0)})
     End Sub
