@@ -278,6 +278,8 @@ Public Class Form1
     End Sub
 
     Private Sub HorizontalFlipToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HorizontalFlipToolStripMenuItem.Click
+        ' Flips a clone: once drawn, an image flipped in place is saved unflipped under Mono.
+        pic1.Image = pic1.Image.Clone
         pic1.Image.RotateFlip(RotateFlipType.RotateNoneFlipX)
         pic1.Refresh()
 
@@ -292,6 +294,7 @@ Public Class Form1
     End Sub
 
     Private Sub VerticleFlipToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VerticleFlipToolStripMenuItem.Click
+        pic1.Image = pic1.Image.Clone
         pic1.Image.RotateFlip(RotateFlipType.RotateNoneFlipY)
         pic1.Refresh()
         Dim title As String = IO.Path.GetFileName(lstimagelocation.SelectedItem.ToString).ToString

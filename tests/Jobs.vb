@@ -220,11 +220,14 @@ Public Class Jobs
                    Ui.OpenFolder(folder)
                    Dim corners = Function(image As Bitmap) {image.GetPixel(0, 0), image.GetPixel(1, 0), image.GetPixel(0, 1), image.GetPixel(1, 1)}.Select(Function(c) c.ToArgb())
                    Dim turn = Sub(item As ToolStripMenuItem, name As String, colours As Color())
+                                  Main.pic1.Refresh()
                                   item.PerformClick()
-                                  Assert.True(File.Exists(Path.Combine(Directory.GetCurrentDirectory(), name)))
                                   Assert.Equal(name, Titles().Last())
                                   Assert.Equal(name, Locations().Last())
                                   Assert.Equal(colours.Select(Function(c) c.ToArgb()), corners(DirectCast(Main.pic1.Image, Bitmap)))
+                                  Using saved As New Bitmap(Path.Combine(Directory.GetCurrentDirectory(), name))
+                                      Assert.Equal(colours.Select(Function(c) c.ToArgb()), corners(saved))
+                                  End Using
                               End Sub
                    turn(Main.DegreeClockwiseToolStripMenuItem, "new_a.png", {Color.Green, Color.Red, Color.White, Color.Blue})
                    turn(Main.DegreeAnticlockwiseToolStripMenuItem, "new_new_a.png", {Color.Red, Color.Blue, Color.Green, Color.White})
