@@ -226,7 +226,7 @@ Partial Class Form1
         '
         'openimage
         '
-        Me.openimage.Filter = "PNG|*.png|JPEG|*.jpeg|JPG|*.jpg|GIF|*.gif|BMP|*.bmp|EMF|*.emf|WMF|*wmf"
+        Me.openimage.Filter = "PNG|*.png|JPEG|*.jpeg|JPG|*.jpg|GIF|*.gif|BMP|*.bmp|EMF|*.emf|WMF|*.wmf"
         Me.openimage.Title = "Open Single Image"
         '
         'openfolder
@@ -250,7 +250,7 @@ Partial Class Form1
         '
         'SavePic
         '
-        Me.SavePic.Filter = "PNG|*.png|JPEG|*.jpeg|JPG|*.jpg|GIF|*.gif|BMP|*.bmp|EMF|*.emf|WMF|*wmf"
+        Me.SavePic.Filter = "PNG|*.png|JPEG|*.jpeg|JPG|*.jpg|GIF|*.gif|BMP|*.bmp|EMF|*.emf|WMF|*.wmf"
         '
         'pnlhome
         '

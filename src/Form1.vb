@@ -31,6 +31,8 @@ Public Class Form1
     ''' list, so one click runs the body twice and loads the file twice.
     ''' </summary>
     Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstimagetitle.SelectedIndexChanged, lstimagelocation.SelectedIndexChanged
+        ' A deselection, index -1, leaves the preview as it is.
+        If lstimagetitle.SelectedIndex = -1 Then Exit Sub
         ' The two lists are parallel: the title at index i names the path at index i. Every add
         ' and clear elsewhere touches both in the same order, or the preview shows the wrong file.
         lstimagelocation.SelectedIndex = lstimagetitle.SelectedIndex
@@ -151,9 +153,8 @@ Public Class Form1
                 lstimagelocation.Items.Add(flstpng.Path & IO.Path.DirectorySeparatorChar & flstpng.SelectedItem.ToString)
             End While
             Timer1.Stop()
-            ' Index 0 is the first item of the whole list, not the first file of this folder, when
-            ' the list already held images.
-            lstimagetitle.SelectedIndex = 0
+            ' The first file of this folder, after any images that the list already held.
+            lstimagetitle.SelectedIndex = lstimagetitle.Items.Count - flstpng.Items.Count
         Else
             Timer1.Stop()
         End If
@@ -164,10 +165,10 @@ Public Class Form1
             MsgBox("There is nothing on your clipboard to paste")
             Exit Sub
         End If
-        ' The name is built from hour, minute and millisecond with no padding and no seconds.
-        ' 10:05 at 123 ms gives clipboarditem105123.png, and 10:51 at 23 ms gives the same name.
+        ' The name is built from hour, minute and millisecond, padded to 2, 2 and 3 digits, with no
+        ' seconds: 10:05 at 23 ms gives clipboarditem1005023.png.
         ' The file goes to the process's current directory.
-        Dim filelocation As String = My.Computer.FileSystem.CurrentDirectory & IO.Path.DirectorySeparatorChar & "clipboarditem" & Date.Now.Hour.ToString & Date.Now.Minute.ToString & Date.Now.Millisecond.ToString & ".png"
+        Dim filelocation As String = My.Computer.FileSystem.CurrentDirectory & IO.Path.DirectorySeparatorChar & "clipboarditem" & Date.Now.Hour.ToString("00") & Date.Now.Minute.ToString("00") & Date.Now.Millisecond.ToString("000") & ".png"
 
         My.Computer.Clipboard.GetImage.Save(filelocation)
 
@@ -246,7 +247,8 @@ Public Class Form1
 
     Private Sub DegreeClockwiseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DegreeClockwiseToolStripMenuItem.Click
         ' RotateFlip changes pic1.Image in place. The preview and the image saved below are the
-        ' same object. Needs a selected list item.
+        ' same object. With no list item selected it does nothing.
+        If lstimagelocation.SelectedItem Is Nothing Then Exit Sub
         pic1.Image.RotateFlip(RotateFlipType.Rotate90FlipNone)
         pic1.Refresh()
 
@@ -265,6 +267,7 @@ Public Class Form1
     End Sub
 
     Private Sub DegreeAnticlockwiseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DegreeAnticlockwiseToolStripMenuItem.Click
+        If lstimagelocation.SelectedItem Is Nothing Then Exit Sub
         pic1.Image.RotateFlip(RotateFlipType.Rotate270FlipNone)
         pic1.Refresh()
 
@@ -278,6 +281,7 @@ Public Class Form1
     End Sub
 
     Private Sub HorizontalFlipToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HorizontalFlipToolStripMenuItem.Click
+        If lstimagelocation.SelectedItem Is Nothing Then Exit Sub
         ' Flips a clone: once drawn, an image flipped in place is saved unflipped under Mono.
         pic1.Image = pic1.Image.Clone
         pic1.Image.RotateFlip(RotateFlipType.RotateNoneFlipX)
@@ -294,6 +298,7 @@ Public Class Form1
     End Sub
 
     Private Sub VerticleFlipToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VerticleFlipToolStripMenuItem.Click
+        If lstimagelocation.SelectedItem Is Nothing Then Exit Sub
         pic1.Image = pic1.Image.Clone
         pic1.Image.RotateFlip(RotateFlipType.RotateNoneFlipY)
         pic1.Refresh()
@@ -317,12 +322,14 @@ Public Class Form1
         Else
             If SavePic.ShowDialog = Windows.Forms.DialogResult.OK Then
                 pic1.Image.Save(SavePic.FileName)
+            Else
+                Exit Sub
             End If
         End If
 
 
-        ' Runs whether or not the save dialog was confirmed, so every click also writes a new_
-        ' copy to the current directory.
+        ' Runs once the save dialog is confirmed, so each save also writes a new_ copy to the
+        ' current directory.
         Dim title As String = IO.Path.GetFileName(lstimagelocation.SelectedItem.ToString).ToString
         Dim file As String = "new_" & title
         pic1.Image.Save(file)

@@ -99,7 +99,7 @@ Partial Class crop
         '
         'SavePic
         '
-        Me.SavePic.Filter = "PNG|*.png|JPEG|*.jpeg|JPG|*.jpg|GIF|*.gif|BMP|*.bmp|EMF|*.emf|WMF|*wmf"
+        Me.SavePic.Filter = "PNG|*.png|JPEG|*.jpeg|JPG|*.jpg|GIF|*.gif|BMP|*.bmp|EMF|*.emf|WMF|*.wmf"
         '
         'p
         '

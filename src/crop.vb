@@ -11,8 +11,9 @@ Public Class crop
 
     Private Sub btnCrop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btncrop.Click
         Try
-            ' Width is 0 before any drag and negative after a leftward drag; both end here.
-            If cropWidth < 1 Then
+            ' Width and height are 0 before any drag and negative after a leftward or upward drag;
+            ' all end here.
+            If cropWidth < 1 Or cropHeight < 1 Then
                 MessageBox.Show("Nothing has been cropped", "Error", MessageBoxButtons.OK, _
                                 MessageBoxIcon.Error)
                 Exit Sub
@@ -27,6 +28,8 @@ Public Class crop
             cropBitmap = New Bitmap(cropWidth, cropHeight)
             Dim G As Graphics = Graphics.FromImage(cropBitmap)
             G.DrawImage(bitmap1, 0, 0, Rect, GraphicsUnit.Pixel)
+            G.Dispose()
+            bitmap1.Dispose()
             pbcrop.Image = cropBitmap
         Catch ex As Exception
             MessageBox.Show(ex.Message, " Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -38,6 +41,8 @@ Public Class crop
             If e.Button = Windows.Forms.MouseButtons.Left Then
                 cropX = e.X
                 cropY = e.Y
+                cropWidth = 0
+                cropHeight = 0
                 ' The pen is rebuilt on each press, so changes to the public pen settings apply
                 ' from the next drag.
                 cropPen = New Pen(cropPenColor, cropPenSize)
@@ -59,7 +64,7 @@ Public Class crop
             MessageBox.Show(ex.Message, " Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
         Try
-            If cropWidth < 1 Then
+            If cropWidth < 1 Or cropHeight < 1 Then
                 MessageBox.Show("Nothing has been cropped", "Error", MessageBoxButtons.OK, _
                                 MessageBoxIcon.Error)
                 Exit Sub
@@ -70,6 +75,8 @@ Public Class crop
             cropBitmap = New Bitmap(cropWidth, cropHeight)
             Dim G As Graphics = Graphics.FromImage(cropBitmap)
             G.DrawImage(bitmap1, 0, 0, Rect, GraphicsUnit.Pixel)
+            G.Dispose()
+            bitmap1.Dispose()
             pbcrop.Image = cropBitmap
         Catch ex As Exception
             MessageBox.Show(ex.Message, " Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -87,8 +94,10 @@ Public Class crop
                 ' These are end minus start, so dragging left or up gives negative sizes.
                 cropWidth = e.X - cropX
                 cropHeight = e.Y - cropY
-                p.CreateGraphics().DrawRectangle(cropPen, cropX, cropY, _
-                                                   cropWidth, cropHeight)
+                Using G As Graphics = p.CreateGraphics()
+                    G.DrawRectangle(cropPen, cropX, cropY, _
+                                    cropWidth, cropHeight)
+                End Using
             End If
             GC.Collect()
         Catch ex As Exception

@@ -165,6 +165,10 @@ Public Class Jobs
                    Ui.OpenFolder(folder)
                    Main.ToolStripButton2.PerformClick()
                    Assert.Equal(2, Main.lstimagetitle.CheckedItems.Count)
+                   ' A deselection keeps the preview.
+                   Dim shown As Image = Main.pic1.Image
+                   Main.lstimagetitle.SelectedIndex = -1
+                   Assert.Same(shown, Main.pic1.Image)
                    Main.ToolStripButton4.PerformClick()
                    Assert.Equal(0, Main.lstimagetitle.CheckedItems.Count)
                    Main.ToolStripButton5.PerformClick()
@@ -209,12 +213,19 @@ Public Class Jobs
                    Ui.OpenFolder(folder)
                    Main.ToolStripButton10.PerformClick()
                    Assert.Equal("Nothing has been cropped", Ui.Said(AddressOf Program.Forms.crop.btncrop.PerformClick))
+                   ' Up and to the right: the height is negative.
+                   Ui.Mouse(Program.Forms.crop.p, "OnMouseDown", MouseButtons.Left, 10, 60)
+                   Ui.Mouse(Program.Forms.crop.p, "OnMouseMove", MouseButtons.Left, 110, 10)
+                   Assert.Equal("Nothing has been cropped", Ui.Said(Sub() Ui.Mouse(Program.Forms.crop.p, "OnMouseUp", MouseButtons.Left, 110, 10)))
                End Sub)
     End Sub
 
     <Fact>
     Public Sub RotateAndFlipTurnThePreviewAndSaveACopy()
         Ui.Run(Sub()
+                   ' With no image open, each does nothing.
+                   Array.ForEach({Main.DegreeClockwiseToolStripMenuItem, Main.DegreeAnticlockwiseToolStripMenuItem, Main.HorizontalFlipToolStripMenuItem, Main.VerticleFlipToolStripMenuItem}, Sub(item) item.PerformClick())
+                   Assert.Empty(Titles())
                    Dim folder As String = Ui.NewFolder()
                    Ui.Picture(Path.Combine(folder, "a.png"), 2, 2, Imaging.ImageFormat.Png)
                    Ui.OpenFolder(folder)
