@@ -66,7 +66,7 @@ Public Class convert
             Exit Sub
         End If
 
-        Dim OPformatPN As System.Drawing.Imaging.ImageFormat = Imaging.ImageFormat.Png
+        Dim OPformatPNG As System.Drawing.Imaging.ImageFormat = Imaging.ImageFormat.Png
         Dim OPformatJPEG As System.Drawing.Imaging.ImageFormat = Imaging.ImageFormat.Jpeg
         Dim OPformatJPG As System.Drawing.Imaging.ImageFormat = Imaging.ImageFormat.Jpeg
         Dim OPformatGIF As System.Drawing.Imaging.ImageFormat = Imaging.ImageFormat.Gif
@@ -82,7 +82,7 @@ Public Class convert
             ' Selecting index 0 raises SelectedIndexChanged, which loads the first picture into
             ' pic1 before it is saved.
             checkedListBox1.SelectedIndex = 0
-            pic1.Image.Save(TextBox1.Text & IO.Path.DirectorySeparatorChar & System.IO.Path.GetFileNameWithoutExtension(Form1.lstimagelocation.SelectedItem.ToString) & Label3.Text, OPformatPN)
+            pic1.Image.Save(TextBox1.Text & IO.Path.DirectorySeparatorChar & System.IO.Path.GetFileNameWithoutExtension(Form1.lstimagelocation.SelectedItem.ToString) & Label3.Text, OPformatPNG)
 
             ' The first item is saved before the loop, and each pass moves one item ahead and
             ' saves it. With 3 items, saves happen at index 0, 1 and 2, so Count saves in all.
@@ -92,7 +92,7 @@ Public Class convert
                 converting.lblcurrent.Text = checkedListBox1.SelectedIndex + 1
                 checkedListBox1.SelectedIndex = checkedListBox1.SelectedIndex + 1
 
-                pic1.Image.Save(TextBox1.Text & IO.Path.DirectorySeparatorChar & System.IO.Path.GetFileNameWithoutExtension(Form1.lstimagelocation.SelectedItem.ToString) & Label3.Text, OPformatPN)
+                pic1.Image.Save(TextBox1.Text & IO.Path.DirectorySeparatorChar & System.IO.Path.GetFileNameWithoutExtension(Form1.lstimagelocation.SelectedItem.ToString) & Label3.Text, OPformatPNG)
             Loop
             ' Stopping here keeps the next tick from running the whole batch again.
             Timer1.Stop()
