@@ -25,7 +25,7 @@ Partial Class converting
         Me.Label2 = New System.Windows.Forms.Label
         Me.lblcurrent = New System.Windows.Forms.Label
         Me.Label5 = New System.Windows.Forms.Label
-        Me.lbltitle = New System.Windows.Forms.Label
+        Me.lbltotal = New System.Windows.Forms.Label
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -92,15 +92,15 @@ Partial Class converting
         Me.Label5.TabIndex = 6
         Me.Label5.Text = "/"
         '
-        'lbltitle
+        'lbltotal
         '
-        Me.lbltitle.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lbltitle.ForeColor = System.Drawing.Color.White
-        Me.lbltitle.Location = New System.Drawing.Point(233, 94)
-        Me.lbltitle.Name = "lbltitle"
-        Me.lbltitle.Size = New System.Drawing.Size(76, 23)
-        Me.lbltitle.TabIndex = 7
-        Me.lbltitle.Text = "0"
+        Me.lbltotal.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbltotal.ForeColor = System.Drawing.Color.White
+        Me.lbltotal.Location = New System.Drawing.Point(233, 94)
+        Me.lbltotal.Name = "lbltotal"
+        Me.lbltotal.Size = New System.Drawing.Size(76, 23)
+        Me.lbltotal.TabIndex = 7
+        Me.lbltotal.Text = "0"
         '
         'converting
         '
@@ -109,7 +109,7 @@ Partial Class converting
         Me.BackColor = System.Drawing.Color.DimGray
         Me.ClientSize = New System.Drawing.Size(457, 123)
         Me.ControlBox = False
-        Me.Controls.Add(Me.lbltitle)
+        Me.Controls.Add(Me.lbltotal)
         Me.Controls.Add(Me.Label5)
         Me.Controls.Add(Me.lblcurrent)
         Me.Controls.Add(Me.Label2)
@@ -132,5 +132,5 @@ Partial Class converting
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents lblcurrent As System.Windows.Forms.Label
     Friend WithEvents Label5 As System.Windows.Forms.Label
-    Friend WithEvents lbltitle As System.Windows.Forms.Label
+    Friend WithEvents lbltotal As System.Windows.Forms.Label
 End Class
