@@ -30,7 +30,7 @@ Public Class Form1
     ''' Handles both lists. Setting lstimagelocation.SelectedIndex raises this event again for that
     ''' list, so one click runs the body twice and loads the file twice.
     ''' </summary>
-    Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstimagetitle.SelectedIndexChanged, lstimagelocation.SelectedIndexChanged
+    Private Sub lstimagetitle_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstimagetitle.SelectedIndexChanged, lstimagelocation.SelectedIndexChanged
         ' A deselection, index -1, leaves the preview as it is.
         If lstimagetitle.SelectedIndex = -1 Then Exit Sub
         ' The two lists are parallel: the title at index i names the path at index i. Every add

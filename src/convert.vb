@@ -4,7 +4,7 @@
 ''' </summary>
 Public Class convert
 
-    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pic1.Click
+    Private Sub pic1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pic1.Click
 
     End Sub
 
