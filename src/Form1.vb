@@ -38,23 +38,23 @@ Public Class Form1
         lstimagelocation.SelectedIndex = lstimagetitle.SelectedIndex
         ' Image.FromFile keeps the source file open for as long as pic1 holds this image.
         pic1.Image = Image.FromFile(lstimagelocation.SelectedItem)
-        lblimage.Text = IO.Path.GetFileName(lstimagelocation.SelectedItem.ToString).ToString
+        lblimage.Text = IO.Path.GetFileName(lstimagelocation.SelectedItem.ToString)
 
-        lblextension.Text = IO.Path.GetExtension(lstimagelocation.SelectedItem.ToString).ToString
+        lblextension.Text = IO.Path.GetExtension(lstimagelocation.SelectedItem.ToString)
 
     End Sub
 
     Private Sub OpenSingleImageToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenSingleImageToolStripMenuItem.Click
         If openimage.ShowDialog() = Windows.Forms.DialogResult.OK Then
             lstimagelocation.Items.Add(openimage.FileName)
-            lstimagetitle.Items.Add(IO.Path.GetFileName(openimage.FileName).ToString)
+            lstimagetitle.Items.Add(IO.Path.GetFileName(openimage.FileName))
             lstimagetitle.SelectedIndex = lstimagetitle.Items.Count - 1
         End If
     End Sub
 
     Private Sub OpenFolderOfImagesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenFolderOfImagesToolStripMenuItem.Click
         If openfolder.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            flstpng.Path = openfolder.SelectedPath.ToString
+            flstpng.Path = openfolder.SelectedPath
             Timer1.Start()
         End If
 
@@ -252,7 +252,7 @@ Public Class Form1
         pic1.Image.RotateFlip(RotateFlipType.Rotate90FlipNone)
         pic1.Refresh()
 
-        Dim title As String = IO.Path.GetFileName(lstimagelocation.SelectedItem.ToString).ToString
+        Dim title As String = IO.Path.GetFileName(lstimagelocation.SelectedItem.ToString)
         ' The path is relative, so the copy lands in the current directory, not beside the source.
         ' Rotating new_a.png gives new_new_a.png.
         Dim file As String = "new_" & title
@@ -260,7 +260,7 @@ Public Class Form1
         ' carries.
         pic1.Image.Save(file)
 
-        lstimagelocation.Items.Add(file.ToString)
+        lstimagelocation.Items.Add(file)
         lstimagetitle.Items.Add(IO.Path.GetFileName(file))
         ' Selecting the new entry reloads the preview from the saved copy.
         lstimagetitle.SelectedIndex = lstimagetitle.Items.Count - 1
@@ -271,11 +271,11 @@ Public Class Form1
         pic1.Image.RotateFlip(RotateFlipType.Rotate270FlipNone)
         pic1.Refresh()
 
-        Dim title As String = IO.Path.GetFileName(lstimagelocation.SelectedItem.ToString).ToString
+        Dim title As String = IO.Path.GetFileName(lstimagelocation.SelectedItem.ToString)
         Dim file As String = "new_" & title
         pic1.Image.Save(file)
 
-        lstimagelocation.Items.Add(file.ToString)
+        lstimagelocation.Items.Add(file)
         lstimagetitle.Items.Add(IO.Path.GetFileName(file))
         lstimagetitle.SelectedIndex = lstimagetitle.Items.Count - 1
     End Sub
@@ -287,11 +287,11 @@ Public Class Form1
         pic1.Image.RotateFlip(RotateFlipType.RotateNoneFlipX)
         pic1.Refresh()
 
-        Dim title As String = IO.Path.GetFileName(lstimagelocation.SelectedItem.ToString).ToString
+        Dim title As String = IO.Path.GetFileName(lstimagelocation.SelectedItem.ToString)
         Dim file As String = "new_" & title
         pic1.Image.Save(file)
 
-        lstimagelocation.Items.Add(file.ToString)
+        lstimagelocation.Items.Add(file)
         lstimagetitle.Items.Add(IO.Path.GetFileName(file))
 
         lstimagetitle.SelectedIndex = lstimagetitle.Items.Count - 1
@@ -302,11 +302,11 @@ Public Class Form1
         pic1.Image = pic1.Image.Clone
         pic1.Image.RotateFlip(RotateFlipType.RotateNoneFlipY)
         pic1.Refresh()
-        Dim title As String = IO.Path.GetFileName(lstimagelocation.SelectedItem.ToString).ToString
+        Dim title As String = IO.Path.GetFileName(lstimagelocation.SelectedItem.ToString)
         Dim file As String = "new_" & title
         pic1.Image.Save(file)
 
-        lstimagelocation.Items.Add(file.ToString)
+        lstimagelocation.Items.Add(file)
         lstimagetitle.Items.Add(IO.Path.GetFileName(file))
         lstimagetitle.SelectedIndex = lstimagetitle.Items.Count - 1
     End Sub
@@ -330,11 +330,11 @@ Public Class Form1
 
         ' Runs once the save dialog is confirmed, so each save also writes a new_ copy to the
         ' current directory.
-        Dim title As String = IO.Path.GetFileName(lstimagelocation.SelectedItem.ToString).ToString
+        Dim title As String = IO.Path.GetFileName(lstimagelocation.SelectedItem.ToString)
         Dim file As String = "new_" & title
         pic1.Image.Save(file)
 
-        lstimagelocation.Items.Add(file.ToString)
+        lstimagelocation.Items.Add(file)
         lstimagetitle.Items.Add(IO.Path.GetFileName(file))
         lstimagetitle.SelectedIndex = lstimagetitle.Items.Count - 1
 

@@ -42,8 +42,8 @@ Public Class convert
     ''' </summary>
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         If openfolder.ShowDialog = Windows.Forms.DialogResult.OK Then
-            TextBox1.Text = openfolder.SelectedPath.ToString
-            options.TextBox1.Text = openfolder.SelectedPath.ToString
+            TextBox1.Text = openfolder.SelectedPath
+            options.TextBox1.Text = openfolder.SelectedPath
         End If
     End Sub
 
@@ -178,7 +178,7 @@ Public Class convert
         ' This runs after every tick that gets past the empty check, even if no branch matched
         ' lblfileextension.
         converting.Hide()
-        Dim result As Integer = MsgBox("Conversion is complete, do you want to open the location where they are stored", MsgBoxStyle.YesNo)
+        Dim result As MsgBoxResult = MsgBox("Conversion is complete, do you want to open the location where they are stored", MsgBoxStyle.YesNo)
 
         If result = MsgBoxResult.Yes Then
             ' Passing a folder path to Process.Start opens it in the shell. Both answers then

@@ -119,12 +119,12 @@ Public Class crop
         Me.Hide()
         Dim fna1 As String
         Dim fne1 As String
-        fne1 = System.IO.Path.GetFileName(Label3.Text).ToString
+        fne1 = System.IO.Path.GetFileName(Label3.Text)
         ' The name is the 0-999 millisecond count plus the source file name, e.g. 347photo.png. It
         ' is a relative path, so the file goes under the current directory.
         fna1 = Date.Now.Millisecond.ToString & fne1
         pbcrop.Image.Save(fna1)
-        Form1.lstimagelocation.Items.Add(fna1.ToString)
+        Form1.lstimagelocation.Items.Add(fna1)
         Form1.lstimagetitle.Items.Add(System.IO.Path.GetFileName(fna1))
         Form1.lstimagetitle.SelectedIndex = Form1.lstimagetitle.Items.Count - 1
         Me.Hide()
