@@ -117,15 +117,15 @@ Public Class crop
         Me.Opacity = 0.1
         Form1.pic1.Image = pbcrop.Image
         Me.Hide()
-        Dim fna1 As String
-        Dim fne1 As String
-        fne1 = System.IO.Path.GetFileName(Label3.Text)
+        Dim file As String
+        Dim title As String
+        title = System.IO.Path.GetFileName(Label3.Text)
         ' The name is the 0-999 millisecond count plus the source file name, e.g. 347photo.png. It
         ' is a relative path, so the file goes under the current directory.
-        fna1 = Date.Now.Millisecond.ToString & fne1
-        pbcrop.Image.Save(fna1)
-        Form1.lstimagelocation.Items.Add(fna1)
-        Form1.lstimagetitle.Items.Add(System.IO.Path.GetFileName(fna1))
+        file = Date.Now.Millisecond.ToString & title
+        pbcrop.Image.Save(file)
+        Form1.lstimagelocation.Items.Add(file)
+        Form1.lstimagetitle.Items.Add(System.IO.Path.GetFileName(file))
         Form1.lstimagetitle.SelectedIndex = Form1.lstimagetitle.Items.Count - 1
         Me.Hide()
     End Sub
